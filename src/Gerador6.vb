@@ -1,0 +1,112 @@
+Public Class Gerador6
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim OperandoF, OperadorF As String
+        Dim OperandoC As String = ""
+        OperandoF = ""
+        OperadorF = ""
+        If Constante.Checked Then
+            OperandoC = NumericUpDown2.Value.ToString
+        ElseIf Variável.Checked Then
+            OperandoC = "$game_variables[" & NumericUpDown3.Value.ToString & "]"
+        ElseIf OutraVariável.Checked Then
+            OperandoC = TextBox2.Text
+        End If
+        If Substituir.Checked Then
+            OperandoF = "="
+        ElseIf Adicionar.Checked Then
+            OperandoF = "+="
+        ElseIf Subtrair.Checked Then
+            OperandoF = "-="
+        ElseIf Multiplicar.Checked Then
+            OperandoF = "*="
+        ElseIf Dividir.Checked Then
+            OperandoF = "/="
+        ElseIf Porcentagem.Checked Then
+            OperandoF = "%="
+        End If
+        ' The cases must follow the order of ComboBox1's items in the designer; "MP" maps to "sp".
+        Select Case ComboBox1.SelectedIndex
+            Case 0
+                OperadorF = "level"
+            Case 1
+                OperadorF = "exp"
+            Case 2
+                OperadorF = "hp"
+            Case 3
+                OperadorF = "sp"
+            Case 4
+                OperadorF = "maxhp"
+            Case 5
+                OperadorF = "maxsp"
+            Case 6
+                OperadorF = "str"
+            Case 7
+                OperadorF = "dex"
+            Case 8
+                OperadorF = "agi"
+            Case 9
+                OperadorF = "int"
+            Case 10
+                OperadorF = "atk"
+            Case 11
+                OperadorF = "pdef"
+            Case 12
+                OperadorF = "mdef"
+            Case 13
+                OperadorF = "eva"
+        End Select
+        TextBox1.Text = "actor = $game_actors[" & NumericUpDown1.Value.ToString & "]"
+        ' Example: hero 1, HP, "+", constant 50 gives "actor.hp += 50" as the second line.
+        TextBox1.Text = TextBox1.Text & ControlChars.CrLf & "actor." & OperadorF & " " & OperandoF & " " & OperandoC
+        ' Insertion stays off until a snippet has been generated.
+        Button2.Enabled = True
+    End Sub
+
+    Private Sub Constante_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Constante.CheckedChanged
+        If Constante.Checked Then
+            NumericUpDown2.Enabled = True
+        Else
+            NumericUpDown2.Enabled = False
+        End If
+    End Sub
+
+    Private Sub Variável_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Variável.CheckedChanged
+        If Variável.Checked Then
+            NumericUpDown3.Enabled = True
+        Else
+            NumericUpDown3.Enabled = False
+        End If
+    End Sub
+
+    Private Sub OutraVariável_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutraVariável.CheckedChanged
+        If OutraVariável.Checked Then
+            TextBox2.Enabled = True
+        Else
+            TextBox2.Enabled = False
+        End If
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim mudarparâmetros As String
+        ' The spaces keep the snippet from joining the words on either side of the caret.
+        mudarparâmetros = " " & TextBox1.Text & " "
+        Dim escolhido As Integer
+        escolhido = Gerador1.RichTextBox1.SelectionStart
+        Gerador1.RichTextBox1.Select(0, escolhido)
+        Dim texto1, texto2 As String
+        texto1 = Gerador1.RichTextBox1.SelectedText
+        ' Selects from the caret to the end: the length is the total minus the text before the
+        ' caret, e.g. 20 chars with the caret at 8 selects 12.
+        Gerador1.RichTextBox1.Select(escolhido, Gerador1.RichTextBox1.TextLength - texto1.Length)
+        texto2 = Gerador1.RichTextBox1.SelectedText
+        Gerador1.RichTextBox1.Text = texto1 & mudarparâmetros & texto2
+        ' Puts the caret back where it was, which is before the inserted snippet.
+        Gerador1.RichTextBox1.Select(escolhido, 0)
+    End Sub
+
+    Private Sub Gerador6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' A DropDownList starts with no selection, so this keeps the stat name from being empty.
+        ComboBox1.SelectedIndex = 0
+    End Sub
+End Class

@@ -57,6 +57,11 @@ Public Class Gerador1
         End If
     End Sub
 
+    Private Sub SairToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SairToolStripMenuItem.Click
+        ' Closing asks first, in Gerador2_FormClosing.
+        Me.Close()
+    End Sub
+
     Private Sub NovoToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NovoToolStripMenuItem.Click
         RichTextBox1.Text = ""
     End Sub

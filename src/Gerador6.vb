@@ -88,21 +88,7 @@ Public Class Gerador6
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim mudarparâmetros As String
-        ' The spaces keep the snippet from joining the words on either side of the caret.
-        mudarparâmetros = " " & TextBox1.Text & " "
-        Dim escolhido As Integer
-        escolhido = Gerador1.RichTextBox1.SelectionStart
-        Gerador1.RichTextBox1.Select(0, escolhido)
-        Dim texto1, texto2 As String
-        texto1 = Gerador1.RichTextBox1.SelectedText
-        ' Selects from the caret to the end: the length is the total minus the text before the
-        ' caret, e.g. 20 chars with the caret at 8 selects 12.
-        Gerador1.RichTextBox1.Select(escolhido, Gerador1.RichTextBox1.TextLength - texto1.Length)
-        texto2 = Gerador1.RichTextBox1.SelectedText
-        Gerador1.RichTextBox1.Text = texto1 & mudarparâmetros & texto2
-        ' Puts the caret back where it was, which is before the inserted snippet.
-        Gerador1.RichTextBox1.Select(escolhido, 0)
+        Gerador.AdicionarAoScript(TextBox1.Text)
     End Sub
 
     Private Sub Gerador6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

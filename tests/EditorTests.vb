@@ -1,0 +1,80 @@
+Imports Gerador_de_scripts.My
+
+Public Class EditorTests
+
+    <Fact>
+    Public Sub Novo_empties_the_editor()
+        Editor.Show()
+        Editor.RichTextBox1.Text = "$game_switches[1] = true"
+        Editor.NovoToolStripMenuItem.PerformClick()
+        Assert.Equal("", Editor.RichTextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Each_shortcut_shows_its_label_and_appends_its_own_code()
+        Try
+            For n = 1 To 5
+                MySettings.Default("Código" & n) = "$game_switches[" & n & "] = true"
+            Next
+            Editor.Show()
+            For n = 1 To 5
+                Dim item = Editor.ContextMenuStrip1.Items(n - 1)
+                Assert.Equal(MySettings.Default("Atalho" & n), item.Text)
+                Editor.RichTextBox1.Text = "x"
+                item.PerformClick()
+                Assert.Equal("x" & vbNewLine & "$game_switches[" & n & "] = true", Editor.RichTextBox1.Text)
+            Next
+        Finally
+            MySettings.Default.Reload()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Gerador6_writes_each_stat_operation_and_operand_and_adds_it_at_the_caret()
+        Dim form = MyProject.Forms.Gerador6
+        form.Show()
+        form.NumericUpDown1.Value = 3
+        Dim stats = {"level", "exp", "hp", "sp", "maxhp", "maxsp", "str", "dex", "agi", "int", "atk", "pdef", "mdef", "eva"}
+        For i = 0 To 13
+            form.ComboBox1.SelectedIndex = i
+            form.Button1.PerformClick()
+            Assert.Equal("actor = $game_actors[3]" & vbCrLf & "actor." & stats(i) & " = 0", form.TextBox1.Text)
+        Next
+        Dim operações = {form.Adicionar, form.Subtrair, form.Multiplicar, form.Dividir, form.Porcentagem}
+        Dim sinais = {"+=", "-=", "*=", "/=", "%="}
+        For i = 0 To 4
+            operações(i).Checked = True
+            form.Button1.PerformClick()
+            Assert.EndsWith(vbCrLf & "actor.eva " & sinais(i) & " 0", form.TextBox1.Text)
+        Next
+        form.NumericUpDown2.Value = 50
+        form.Button1.PerformClick()
+        Assert.EndsWith("actor.eva %= 50", form.TextBox1.Text)
+        form.Variável.Checked = True
+        form.NumericUpDown3.Value = 7
+        form.Button1.PerformClick()
+        Assert.EndsWith("actor.eva %= $game_variables[7]", form.TextBox1.Text)
+        form.OutraVariável.Checked = True
+        form.TextBox2.Text = "$game_party.gold"
+        form.Button1.PerformClick()
+        Assert.EndsWith("actor.eva %= $game_party.gold", form.TextBox1.Text)
+
+        Editor.RichTextBox1.Text = "ab"
+        Editor.RichTextBox1.Select(1, 0)
+        form.Button2.PerformClick()
+        Assert.Equal("a " & form.TextBox1.Text & " b", Editor.RichTextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub A_generator_adds_its_snippet_only_after_Gerar_at_the_caret_and_keeps_the_caret()
+        Dim form As New Gerador_de_scripts.Gerador3()
+        form.Show()
+        Assert.False(form.Button2.Enabled)
+        Gerar(form)
+        Editor.RichTextBox1.Text = "if x" & vbLf & "end"
+        Editor.RichTextBox1.Select(4, 0)
+        form.Button2.PerformClick()
+        Assert.Equal("if x $game_switches[1] = true" & vbCrLf & "$game_map.need_refresh = true " & vbLf & "end", Editor.RichTextBox1.Text)
+        Assert.Equal(4, Editor.RichTextBox1.SelectionStart)
+    End Sub
+End Class

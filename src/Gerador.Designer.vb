@@ -41,6 +41,7 @@ Partial Class Gerador
         Me.TextBox1.Multiline = True
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.ReadOnly = True
+        Me.TextBox1.ScrollBars = ScrollBars.Vertical
         Me.TextBox1.Size = New Size(222, 54)
         '
         'Gerador

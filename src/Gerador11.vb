@@ -6,7 +6,7 @@ Public Class Gerador11
             NumericUpDown1.Value.ToString & ", " & NumericUpDown2.Value.ToString & ")"
     End Function
 
-    Private Sub Gerador11_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Gerador11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A DropDownList starts with no selection, so this keeps the kind of sound from being empty.
         ComboBox1.SelectedIndex = 0
     End Sub

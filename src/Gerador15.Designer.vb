@@ -4,6 +4,7 @@ Partial Class Gerador15
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.Label1 = New Label()
         Me.Aumentar = New RadioButton()
         Me.Diminuir = New RadioButton()
         Me.NumericUpDown1 = New NumericUpDown()
@@ -22,9 +23,16 @@ Partial Class Gerador15
         Me.Diminuir.Name = "Diminuir"
         Me.Diminuir.Text = "Diminuir"
         '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New Point(12, 42)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "Quantia"
+        '
         'NumericUpDown1
         '
-        Me.NumericUpDown1.Location = New Point(12, 40)
+        Me.NumericUpDown1.Location = New Point(90, 40)
         Me.NumericUpDown1.Maximum = 9999999
         Me.NumericUpDown1.Name = "NumericUpDown1"
         '
@@ -33,6 +41,7 @@ Partial Class Gerador15
         Me.ClientSize = New Size(302, 175)
         Me.Controls.Add(Me.Aumentar)
         Me.Controls.Add(Me.Diminuir)
+        Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.NumericUpDown1)
         Me.Name = "Gerador15"
         Me.Text = "Mudar Dinheiro"
@@ -42,5 +51,6 @@ Partial Class Gerador15
     End Sub
     Friend WithEvents Aumentar As RadioButton
     Friend WithEvents Diminuir As RadioButton
+    Friend WithEvents Label1 As Label
     Friend WithEvents NumericUpDown1 As NumericUpDown
 End Class

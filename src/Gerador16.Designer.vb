@@ -4,6 +4,7 @@ Partial Class Gerador16
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.Label2 = New Label()
         Me.Label1 = New Label()
         Me.NumericUpDown1 = New NumericUpDown()
         Me.Aumentar = New RadioButton()
@@ -38,21 +39,28 @@ Partial Class Gerador16
         Me.Diminuir.Name = "Diminuir"
         Me.Diminuir.Text = "Diminuir"
         '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New Point(12, 68)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Text = "Quantidade"
+        '
         'NumericUpDown2
         '
-        Me.NumericUpDown2.Location = New Point(228, 40)
+        Me.NumericUpDown2.Location = New Point(90, 66)
         Me.NumericUpDown2.Maximum = 99
         Me.NumericUpDown2.Minimum = 1
         Me.NumericUpDown2.Name = "NumericUpDown2"
-        Me.NumericUpDown2.Size = New Size(62, 20)
         '
         'Gerador16
         '
-        Me.ClientSize = New Size(302, 177)
+        Me.ClientSize = New Size(302, 203)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.NumericUpDown1)
         Me.Controls.Add(Me.Aumentar)
         Me.Controls.Add(Me.Diminuir)
+        Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.NumericUpDown2)
         Me.Name = "Gerador16"
         Me.Text = "Mudar Itens"
@@ -64,5 +72,6 @@ Partial Class Gerador16
     Friend WithEvents NumericUpDown1 As NumericUpDown
     Friend WithEvents Aumentar As RadioButton
     Friend WithEvents Diminuir As RadioButton
+    Friend WithEvents Label2 As Label
     Friend WithEvents NumericUpDown2 As NumericUpDown
 End Class

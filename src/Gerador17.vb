@@ -6,7 +6,7 @@ Public Class Gerador17
             "(Input::" & ComboBox1.Text & ")" & ControlChars.CrLf & ControlChars.CrLf & "end"
     End Function
 
-    Private Sub Gerador17_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Gerador17_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A DropDownList starts with no selection, so this keeps the key from being empty.
         ComboBox1.SelectedIndex = 0
     End Sub

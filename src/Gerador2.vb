@@ -7,7 +7,7 @@ Public Class Gerador2
             ControlChars.CrLf & "$game_map.need_refresh = true"
     End Function
 
-    Private Sub Gerador2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Gerador2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A DropDownList starts with no selection, so this keeps the operator from being empty.
         ComboBox1.SelectedIndex = 0
     End Sub

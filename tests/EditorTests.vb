@@ -16,13 +16,15 @@ Public Class EditorTests
             For n = 1 To 5
                 MySettings.Default("Código" & n) = "$game_switches[" & n & "] = true"
             Next
-            Editor.Show()
+            ' A new editor, since its Load reads the labels.
+            Dim editor As New Gerador_de_scripts.Gerador1()
+            editor.Show()
             For n = 1 To 5
-                Dim item = Editor.ContextMenuStrip1.Items(n - 1)
+                Dim item = editor.ContextMenuStrip1.Items(n - 1)
                 Assert.Equal(MySettings.Default("Atalho" & n), item.Text)
-                Editor.RichTextBox1.Text = "x"
+                editor.RichTextBox1.Text = "x"
                 item.PerformClick()
-                Assert.Equal("x" & vbNewLine & "$game_switches[" & n & "] = true", Editor.RichTextBox1.Text)
+                Assert.Equal("x" & vbNewLine & "$game_switches[" & n & "] = true", editor.RichTextBox1.Text)
             Next
         Finally
             MySettings.Default.Reload()

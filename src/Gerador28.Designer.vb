@@ -4,6 +4,7 @@ Partial Class Gerador28
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.Label3 = New Label()
         Me.ComboBox1 = New ComboBox()
         Me.Label1 = New Label()
         Me.TextBox2 = New TextBox()
@@ -11,6 +12,13 @@ Partial Class Gerador28
         Me.TextBox3 = New TextBox()
         Me.Button1 = New Button()
         Me.SuspendLayout()
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New Point(12, 15)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Text = "Atalho"
         '
         'ComboBox1
         '
@@ -54,6 +62,7 @@ Partial Class Gerador28
         'Gerador28
         '
         Me.ClientSize = New Size(302, 206)
+        Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.TextBox2)
@@ -66,6 +75,7 @@ Partial Class Gerador28
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents Label3 As Label
     Friend WithEvents ComboBox1 As ComboBox
     Friend WithEvents Label1 As Label
     Friend WithEvents TextBox2 As TextBox

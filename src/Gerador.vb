@@ -28,6 +28,9 @@ Public MustInherit Class Gerador
         Gerador1.RichTextBox1.Select(0, escolhido)
         Dim texto1, texto2 As String
         texto1 = Gerador1.RichTextBox1.SelectedText
+        ' The caret goes back first: at the end of a line, Mono's RichTextBox otherwise leaves the
+        ' next selection empty and the text after the caret is lost.
+        Gerador1.RichTextBox1.Select(escolhido, 0)
         ' Selects from the caret to the end: the length is the total minus the text before the
         ' caret, e.g. 20 chars with the caret at 8 selects 12.
         Gerador1.RichTextBox1.Select(escolhido, Gerador1.RichTextBox1.TextLength - texto1.Length)

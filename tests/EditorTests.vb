@@ -73,10 +73,10 @@ Public Class EditorTests
         form.Show()
         Assert.False(form.Button2.Enabled)
         Gerar(form)
-        Editor.RichTextBox1.Text = "if x" & vbLf & "end"
-        Editor.RichTextBox1.Select(4, 0)
+        Editor.RichTextBox1.Text = "ab" & vbLf & "cd"
+        Editor.RichTextBox1.Select(2, 0)
         form.Button2.PerformClick()
-        Assert.Equal("if x $game_switches[1] = true" & vbCrLf & "$game_map.need_refresh = true " & vbLf & "end", Editor.RichTextBox1.Text)
-        Assert.Equal(4, Editor.RichTextBox1.SelectionStart)
+        Assert.Equal("ab $game_switches[1] = true" & vbCrLf & "$game_map.need_refresh = true " & vbLf & "cd", Editor.RichTextBox1.Text)
+        Assert.Equal(2, Editor.RichTextBox1.SelectionStart)
     End Sub
 End Class

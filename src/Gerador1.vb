@@ -13,9 +13,8 @@ Public Class Gerador1
 
     Private Sub AbrirToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AbrirToolStripMenuItem.Click
         OpenFileDialog1.Filter = "Text files (*.txt)|*.txt"
-        ' The dialog result is not read. The only check before loading is the non-empty FileName
-        ' below.
-        OpenFileDialog1.ShowDialog()
+        ' Cancel keeps the current text, even when an earlier file name is still set.
+        If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         Dim local As String
 
@@ -24,10 +23,10 @@ Public Class Gerador1
 
             Dim abrir As System.IO.FileStream
             Try
-                ' FileMode.Open throws if the file does not exist. This constructor also asks for
-                ' read/write access, so a read-only file throws too. Both cases end in the Catch,
-                ' which shows the message and leaves the current text as it was.
-                abrir = New System.IO.FileStream(local, FileMode.Open)
+                ' FileMode.Open throws if the file does not exist; read access alone is asked, so a
+                ' read-only file opens. A failure ends in the Catch, which shows the message and
+                ' leaves the current text as it was.
+                abrir = New System.IO.FileStream(local, FileMode.Open, FileAccess.Read)
                 ' PlainText replaces the whole box content with the file's characters and applies
                 ' no formatting.
                 RichTextBox1.LoadFile(abrir, RichTextBoxStreamType.PlainText)
@@ -40,7 +39,7 @@ Public Class Gerador1
 
     Private Sub SalvarComoToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SalvarComoToolStripMenuItem.Click
         SaveFileDialog1.Filter = "Text files (*.txt)|*.txt"
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         Dim local As String
 
@@ -48,12 +47,21 @@ Public Class Gerador1
             local = SaveFileDialog1.FileName
 
             ' OpenMode.Output creates the file or truncates an existing one. File number 1 is
-            ' fixed, so it must be closed before any other use of that number.
-            FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
-            ' PrintLine adds a line terminator, so the saved file always ends with a newline, even
-            ' when the box is empty.
-            PrintLine(1, RichTextBox1.Text)
-            FileClose(1)
+            ' fixed, so it is closed even when the write fails; the failure is shown.
+            Try
+                Try
+                    FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
+                    ' PrintLine adds a line terminator, so the saved file always ends with a
+                    ' newline, even when the box is empty.
+                    PrintLine(1, RichTextBox1.Text)
+                Finally
+                    FileClose(1)
+                End Try
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                ' A close that fails on text it could not write leaves the number open; this frees it.
+                FileClose(1)
+            End Try
         End If
     End Sub
 
@@ -70,7 +78,7 @@ Public Class Gerador1
     ''' </summary>
     Private Sub FinalizarScriptToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FinalizarScriptToolStripMenuItem.Click
         SaveFileDialog1.Filter = "Text files (*.txt)|*.txt"
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         Dim local As String
 
@@ -78,9 +86,17 @@ Public Class Gerador1
             local = SaveFileDialog1.FileName
 
             ' Same truncate-and-write as the save above, still on file number 1.
-            FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
-            PrintLine(1, RichTextBox1.Text)
-            FileClose(1)
+            Try
+                Try
+                    FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
+                    PrintLine(1, RichTextBox1.Text)
+                Finally
+                    FileClose(1)
+                End Try
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                FileClose(1)
+            End Try
 
         End If
     End Sub

@@ -79,4 +79,27 @@ Public Class EditorTests
         Assert.Equal("ab $game_switches[1] = true" & vbCrLf & "$game_map.need_refresh = true " & vbLf & "cd", Editor.RichTextBox1.Text)
         Assert.Equal(2, Editor.RichTextBox1.SelectionStart)
     End Sub
+
+    <Fact>
+    Public Sub Open_and_save_do_nothing_on_cancel_and_a_failed_save_is_shown_and_closes_the_file()
+        Dim arquivo = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(arquivo, "p 1")
+        Editor.Show()
+        Editor.RichTextBox1.Text = "p 2"
+        ' As after an earlier open and save of that file.
+        Editor.OpenFileDialog1.FileName = arquivo
+        Editor.SaveFileDialog1.FileName = arquivo
+        Assert.Empty(Responder(AddressOf Editor.AbrirToolStripMenuItem.PerformClick, "Cancel"))
+        Assert.Empty(Responder(AddressOf Editor.SalvarComoToolStripMenuItem.PerformClick, "Cancel"))
+        Assert.Empty(Responder(AddressOf Editor.FinalizarScriptToolStripMenuItem.PerformClick, "Cancel"))
+        Assert.Equal("p 2", Editor.RichTextBox1.Text)
+        Assert.Equal("p 1", IO.File.ReadAllText(arquivo))
+
+        ' A save where no file can be made: the error is shown, and the next save writes.
+        Editor.SaveFileDialog1.FileName = "/proc/gerador.txt"
+        Assert.Empty(Responder(AddressOf Editor.SalvarComoToolStripMenuItem.PerformClick, "Save", "OK"))
+        Editor.SaveFileDialog1.FileName = arquivo
+        Assert.Empty(Responder(AddressOf Editor.FinalizarScriptToolStripMenuItem.PerformClick, "Save", "OK"))
+        Assert.Equal("p 2" & vbCrLf, IO.File.ReadAllText(arquivo))
+    End Sub
 End Class

@@ -5,7 +5,7 @@ Public Class Gerador1
     ''' Runs for every close of this form. Button2 (No) is the default, so pressing Enter keeps the
     ''' editor open, and setting e.Cancel keeps the current text.
     ''' </summary>
-    Private Sub Gerador2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Gerador1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If MessageBox.Show("Você tem certeza que quer sair?", "Fechar Gerador de Scripts", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.No Then
             e.Cancel = True
         End If
@@ -66,7 +66,7 @@ Public Class Gerador1
     End Sub
 
     Private Sub SairToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SairToolStripMenuItem.Click
-        ' Closing asks first, in Gerador2_FormClosing.
+        ' Closing asks first, in Gerador1_FormClosing.
         Me.Close()
     End Sub
 
@@ -141,11 +141,6 @@ Public Class Gerador1
     Private Sub TocarSomToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TocarSomToolStripMenuItem.Click
         Gerador11.Show()
         Gerador11.BringToFront()
-    End Sub
-
-    Private Sub RecuperarTudoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Gerador12.Show()
-        Gerador12.BringToFront()
     End Sub
 
     Private Sub ExecutarAnimaçãoDeBatalhaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExecutarAnimaçãoDeBatalhaToolStripMenuItem.Click
@@ -249,18 +244,12 @@ Public Class Gerador1
         RichTextBox1.Text = RichTextBox1.Text & vbNewLine & My.Settings.Código5
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handler is bound to EfeitoTremor through Handles.
-    ''' </summary>
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EfeitoTremor.Click
+    Private Sub EfeitoTremor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EfeitoTremor.Click
         Gerador20.Show()
         Gerador20.BringToFront()
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handler is bound to the RecuperarTudo item under Grupo.
-    ''' </summary>
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RecuperarTudo.Click
+    Private Sub RecuperarTudo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RecuperarTudo.Click
         Gerador12.Show()
         Gerador12.BringToFront()
     End Sub

@@ -39,7 +39,7 @@ Partial Class Gerador1
         Me.SairToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.FinalizarScriptToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.VariávelToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CódigosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HeróiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MudarGráficoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MoverHeróiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -59,10 +59,10 @@ Partial Class Gerador1
         Me.CriarNovoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MudarImagemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.OpçõesDoMapaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.MudarToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.GráficoDePanoramaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.GráficoDaNévoaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MudarBattlebackToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.DesativarMenuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DesativarSaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DesativarEncontrosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PosiçãoDaMensagemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -133,7 +133,7 @@ Partial Class Gerador1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ArquivoToolStripMenuItem, Me.VariávelToolStripMenuItem, Me.ConfigurarAtalhoToolStripMenuItem, Me.SobreToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ArquivoToolStripMenuItem, Me.CódigosToolStripMenuItem, Me.ConfigurarAtalhoToolStripMenuItem, Me.SobreToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
@@ -188,12 +188,12 @@ Partial Class Gerador1
         Me.FinalizarScriptToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.FinalizarScriptToolStripMenuItem.Text = "&Finalizar script"
         '
-        'VariávelToolStripMenuItem
+        'CódigosToolStripMenuItem
         '
-        Me.VariávelToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HeróiToolStripMenuItem, Me.EventosToolStripMenuItem, Me.GrupoToolStripMenuItem, Me.BitmapToolStripMenuItem, Me.OpçõesDoMapaToolStripMenuItem, Me.EfeitosToolStripMenuItem, Me.SwitchesToolStripMenuItem, Me.VariáveisToolStripMenuItem, Me.TocarSomToolStripMenuItem, Me.ApertarTeclaToolStripMenuItem})
-        Me.VariávelToolStripMenuItem.Name = "VariávelToolStripMenuItem"
-        Me.VariávelToolStripMenuItem.Size = New System.Drawing.Size(63, 20)
-        Me.VariávelToolStripMenuItem.Text = "&Códigos"
+        Me.CódigosToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HeróiToolStripMenuItem, Me.EventosToolStripMenuItem, Me.GrupoToolStripMenuItem, Me.BitmapToolStripMenuItem, Me.OpçõesDoMapaToolStripMenuItem, Me.EfeitosToolStripMenuItem, Me.SwitchesToolStripMenuItem, Me.VariáveisToolStripMenuItem, Me.TocarSomToolStripMenuItem, Me.ApertarTeclaToolStripMenuItem})
+        Me.CódigosToolStripMenuItem.Name = "CódigosToolStripMenuItem"
+        Me.CódigosToolStripMenuItem.Size = New System.Drawing.Size(63, 20)
+        Me.CódigosToolStripMenuItem.Text = "&Códigos"
         '
         'HeróiToolStripMenuItem
         '
@@ -309,16 +309,16 @@ Partial Class Gerador1
         '
         'OpçõesDoMapaToolStripMenuItem
         '
-        Me.OpçõesDoMapaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MudarToolStripMenuItem1, Me.GráficoDaNévoaToolStripMenuItem, Me.MudarBattlebackToolStripMenuItem, Me.ToolStripMenuItem3, Me.DesativarSaveToolStripMenuItem, Me.DesativarEncontrosToolStripMenuItem, Me.PosiçãoDaMensagemToolStripMenuItem})
+        Me.OpçõesDoMapaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GráficoDePanoramaToolStripMenuItem, Me.GráficoDaNévoaToolStripMenuItem, Me.MudarBattlebackToolStripMenuItem, Me.DesativarMenuToolStripMenuItem, Me.DesativarSaveToolStripMenuItem, Me.DesativarEncontrosToolStripMenuItem, Me.PosiçãoDaMensagemToolStripMenuItem})
         Me.OpçõesDoMapaToolStripMenuItem.Name = "OpçõesDoMapaToolStripMenuItem"
         Me.OpçõesDoMapaToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
         Me.OpçõesDoMapaToolStripMenuItem.Text = "&Opções do mapa"
         '
-        'MudarToolStripMenuItem1
+        'GráficoDePanoramaToolStripMenuItem
         '
-        Me.MudarToolStripMenuItem1.Name = "MudarToolStripMenuItem1"
-        Me.MudarToolStripMenuItem1.Size = New System.Drawing.Size(193, 22)
-        Me.MudarToolStripMenuItem1.Text = "&Gráfico de Panorama"
+        Me.GráficoDePanoramaToolStripMenuItem.Name = "GráficoDePanoramaToolStripMenuItem"
+        Me.GráficoDePanoramaToolStripMenuItem.Size = New System.Drawing.Size(193, 22)
+        Me.GráficoDePanoramaToolStripMenuItem.Text = "&Gráfico de Panorama"
         '
         'GráficoDaNévoaToolStripMenuItem
         '
@@ -332,11 +332,11 @@ Partial Class Gerador1
         Me.MudarBattlebackToolStripMenuItem.Size = New System.Drawing.Size(193, 22)
         Me.MudarBattlebackToolStripMenuItem.Text = "&Mudar Battleback"
         '
-        'ToolStripMenuItem3
+        'DesativarMenuToolStripMenuItem
         '
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(193, 22)
-        Me.ToolStripMenuItem3.Text = "&Desativar Menu"
+        Me.DesativarMenuToolStripMenuItem.Name = "DesativarMenuToolStripMenuItem"
+        Me.DesativarMenuToolStripMenuItem.Size = New System.Drawing.Size(193, 22)
+        Me.DesativarMenuToolStripMenuItem.Text = "&Desativar Menu"
         '
         'DesativarSaveToolStripMenuItem
         '
@@ -455,7 +455,7 @@ Partial Class Gerador1
     Friend WithEvents SairToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
-    Friend WithEvents VariávelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CódigosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents FinalizarScriptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SwitchesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -481,10 +481,10 @@ Partial Class Gerador1
     Friend WithEvents CriarNovoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MudarImagemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpçõesDoMapaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MudarToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GráficoDePanoramaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GráficoDaNévoaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MudarBattlebackToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesativarMenuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DesativarSaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DesativarEncontrosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PosiçãoDaMensagemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -178,7 +178,7 @@ Public Class Gerador1
         Gerador19.Show()
         Gerador19.BringToFront()
     End Sub
-    Private Sub MudarToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MudarToolStripMenuItem1.Click
+    Private Sub GráficoDePanoramaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GráficoDePanoramaToolStripMenuItem.Click
         Gerador22.Show()
         Gerador22.BringToFront()
     End Sub
@@ -186,7 +186,7 @@ Public Class Gerador1
         Gerador23.Show()
         Gerador23.BringToFront()
     End Sub
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub DesativarMenuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DesativarMenuToolStripMenuItem.Click
         Gerador24.Show()
         Gerador24.BringToFront()
     End Sub

@@ -1,10 +1,10 @@
 Public Class Gerador6
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim OperandoF, OperadorF As String
+        Dim OperadorF, AtributoF As String
         Dim OperandoC As String = ""
-        OperandoF = ""
         OperadorF = ""
+        AtributoF = ""
         If Constante.Checked Then
             OperandoC = NumericUpDown2.Value.ToString
         ElseIf Variável.Checked Then
@@ -13,52 +13,52 @@ Public Class Gerador6
             OperandoC = TextBox2.Text
         End If
         If Substituir.Checked Then
-            OperandoF = "="
+            OperadorF = "="
         ElseIf Adicionar.Checked Then
-            OperandoF = "+="
+            OperadorF = "+="
         ElseIf Subtrair.Checked Then
-            OperandoF = "-="
+            OperadorF = "-="
         ElseIf Multiplicar.Checked Then
-            OperandoF = "*="
+            OperadorF = "*="
         ElseIf Dividir.Checked Then
-            OperandoF = "/="
+            OperadorF = "/="
         ElseIf Porcentagem.Checked Then
-            OperandoF = "%="
+            OperadorF = "%="
         End If
         ' The cases must follow the order of ComboBox1's items in the designer; "MP" maps to "sp".
         Select Case ComboBox1.SelectedIndex
             Case 0
-                OperadorF = "level"
+                AtributoF = "level"
             Case 1
-                OperadorF = "exp"
+                AtributoF = "exp"
             Case 2
-                OperadorF = "hp"
+                AtributoF = "hp"
             Case 3
-                OperadorF = "sp"
+                AtributoF = "sp"
             Case 4
-                OperadorF = "maxhp"
+                AtributoF = "maxhp"
             Case 5
-                OperadorF = "maxsp"
+                AtributoF = "maxsp"
             Case 6
-                OperadorF = "str"
+                AtributoF = "str"
             Case 7
-                OperadorF = "dex"
+                AtributoF = "dex"
             Case 8
-                OperadorF = "agi"
+                AtributoF = "agi"
             Case 9
-                OperadorF = "int"
+                AtributoF = "int"
             Case 10
-                OperadorF = "atk"
+                AtributoF = "atk"
             Case 11
-                OperadorF = "pdef"
+                AtributoF = "pdef"
             Case 12
-                OperadorF = "mdef"
+                AtributoF = "mdef"
             Case 13
-                OperadorF = "eva"
+                AtributoF = "eva"
         End Select
         TextBox1.Text = "actor = $game_actors[" & NumericUpDown1.Value.ToString & "]"
         ' Example: hero 1, HP, "+", constant 50 gives "actor.hp += 50" as the second line.
-        TextBox1.Text = TextBox1.Text & ControlChars.CrLf & "actor." & OperadorF & " " & OperandoF & " " & OperandoC
+        TextBox1.Text = TextBox1.Text & ControlChars.CrLf & "actor." & AtributoF & " " & OperadorF & " " & OperandoC
         ' Insertion stays off until a snippet has been generated.
         Button2.Enabled = True
     End Sub

@@ -20,23 +20,23 @@ Public MustInherit Class Gerador
     ''' Puts the snippet into the editor at the caret, for this form and for Gerador6.
     ''' </summary>
     Friend Shared Sub AdicionarAoScript(ByVal código As String)
-        Dim mudarparâmetros As String
+        Dim trecho As String
         ' The spaces keep the snippet from joining the words on either side of the caret.
-        mudarparâmetros = " " & código & " "
-        Dim escolhido As Integer
-        escolhido = Gerador1.RichTextBox1.SelectionStart
-        Gerador1.RichTextBox1.Select(0, escolhido)
-        Dim texto1, texto2 As String
-        texto1 = Gerador1.RichTextBox1.SelectedText
+        trecho = " " & código & " "
+        Dim posição As Integer
+        posição = Gerador1.RichTextBox1.SelectionStart
+        Gerador1.RichTextBox1.Select(0, posição)
+        Dim antes, depois As String
+        antes = Gerador1.RichTextBox1.SelectedText
         ' The caret goes back first: at the end of a line, Mono's RichTextBox otherwise leaves the
         ' next selection empty and the text after the caret is lost.
-        Gerador1.RichTextBox1.Select(escolhido, 0)
+        Gerador1.RichTextBox1.Select(posição, 0)
         ' Selects from the caret to the end: the length is the total minus the text before the
         ' caret, e.g. 20 chars with the caret at 8 selects 12.
-        Gerador1.RichTextBox1.Select(escolhido, Gerador1.RichTextBox1.TextLength - texto1.Length)
-        texto2 = Gerador1.RichTextBox1.SelectedText
-        Gerador1.RichTextBox1.Text = texto1 & mudarparâmetros & texto2
+        Gerador1.RichTextBox1.Select(posição, Gerador1.RichTextBox1.TextLength - antes.Length)
+        depois = Gerador1.RichTextBox1.SelectedText
+        Gerador1.RichTextBox1.Text = antes & trecho & depois
         ' Puts the caret back where it was, which is before the inserted snippet.
-        Gerador1.RichTextBox1.Select(escolhido, 0)
+        Gerador1.RichTextBox1.Select(posição, 0)
     End Sub
 End Class

@@ -41,11 +41,7 @@ Public Class Gerador1
         SaveFileDialog1.Filter = "Text files (*.txt)|*.txt"
         If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
-        Dim local As String
-
         If (SaveFileDialog1.FileName <> "") Then
-            local = SaveFileDialog1.FileName
-
             ' OpenMode.Output creates the file or truncates an existing one. File number 1 is
             ' fixed, so it is closed even when the write fails; the failure is shown.
             Try
@@ -80,11 +76,7 @@ Public Class Gerador1
         SaveFileDialog1.Filter = "Text files (*.txt)|*.txt"
         If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
-        Dim local As String
-
         If (SaveFileDialog1.FileName <> "") Then
-            local = SaveFileDialog1.FileName
-
             ' Same truncate-and-write as the save above, still on file number 1.
             Try
                 Try
